@@ -33,12 +33,12 @@ Friend Class frmDistance
 	Dim S As Single
 	
 	''' <summary>
-	''' Runs on every click with no check on the selections. With nothing picked in a list,
-	''' SelectedIndex is -1, so F or T becomes 0. Slot 0 is never filled, so its coordinates are the
-	''' default 0, the same point as Sol. Its name is Nothing, which &amp; joins as an empty string.
+	''' Runs on every click. With nothing picked in a list, SelectedIndex is -1 and there is no
+	''' place to measure, so the click does nothing. Slot 0 is never filled and is never read.
 	''' </summary>
 	Private Sub cmdCompute_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCompute.Click
 		
+		If From.SelectedIndex < 0 Or Target.SelectedIndex < 0 Then Exit Sub
 		' The +1 maps a list position to a table slot. List position 0 is slot 1 because the Load
 		' loop adds slots 1 to 372 in order and neither list is sorted. If either list were
 		' sorted, or items were added, removed or reordered, the name shown would no longer match
@@ -76,8 +76,8 @@ Friend Class frmDistance
 	
 	''' <summary>
 	''' Fills the table, then both lists. The table must be complete before the loop copies names
-	''' into the lists. Compute can read slot 0 if clicked with nothing selected, but it never fails
-	''' for lack of data, because every slot it can reach has been assigned or holds defaults.
+	''' into the lists. Compute reads only the slots behind a picked position, and every one of
+	''' them has been assigned.
 	''' </summary>
 	Private Sub frmDistance_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		

@@ -34,10 +34,15 @@ Public Class FormTests
 	End Sub
 
 	<Fact>
-	Public Sub ComputeWithNothingPickedUsesEmptySlotAtOrigin()
+	Public Sub ComputeWithAListUnpickedShowsNoDistance()
 		Dim form = ShownForm()
+		form.From.SelectedIndex = 0
 		form.cmdCompute.PerformClick()
-		Assert.Equal("Distance from  to  is  0 light years", form.lblOutput.Text)
+		Assert.Equal("", form.lblOutput.Text)
+		form.From.SelectedIndex = -1
+		form.Target.SelectedIndex = 0
+		form.cmdCompute.PerformClick()
+		Assert.Equal("", form.lblOutput.Text)
 		form.Close()
 	End Sub
 
