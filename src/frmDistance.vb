@@ -1965,8 +1965,8 @@ Friend Class frmDistance
 		For I = 1 To 372
 			' Both lists show each name under its own position. Neither list is sorted, so list
 			' position and table slot stay aligned through the +1 in the compute handler.
-			From.Items.Add((SName(I)))
-			Target.Items.Add((SName(I)))
+			From.Items.Add(SName(I))
+			Target.Items.Add(SName(I))
 		Next I
 		
 	End Sub
